@@ -22,7 +22,7 @@ Partial Public Class Form1
             ' and whatever tag follows it.
             E1 = InStr(gameinfo2.Text, L1, CompareMethod.Text) + Len(L1)
             i = E1
-            Do While i < Len(settings.Text)
+            Do While i < Len(gameinfo2.Text)
                 If Mid(gameinfo2.Text, i, 1) = "<" Then Exit Do
                 i = i + 1
             Loop
@@ -33,7 +33,7 @@ Partial Public Class Form1
         If InStr(gameinfo2.Text, L1, CompareMethod.Text) Then
             E1 = InStr(gameinfo2.Text, L1, CompareMethod.Text) + Len(L1)
             i = E1
-            Do While i < Len(settings.Text)
+            Do While i < Len(gameinfo2.Text)
                 If Mid(gameinfo2.Text, i, 1) = "<" Then Exit Do
                 i = i + 1
             Loop
