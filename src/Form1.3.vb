@@ -337,11 +337,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The handler does not test Checked, so it runs when page1 is cleared as well as when it is
-    ''' set. Page n shows sig(3n-2) to sig(3n); page1 shows sig1 to sig3. The captions stay "Sig1"
+    ''' The handler acts only when page1 is set, not when it is cleared, so that the pictures load
+    ''' once. Page n shows sig(3n-2) to sig(3n); page1 shows sig1 to sig3. The captions stay "Sig1"
     ''' to "Sig3" on every page.
     ''' </summary>
     Private Sub page1_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles page1.CheckedChanged
+        If Not page1.Checked Then Exit Sub
         signame1.Text = "Sig1"
         signame2.Text = "Sig2"
         signame3.Text = "Sig3"
@@ -356,6 +357,7 @@ Partial Public Class Form1
     ''' By the same rule as page1, page 2 shows sig4 to sig6.
     ''' </summary>
     Private Sub page2_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles page2.CheckedChanged
+        If Not page2.Checked Then Exit Sub
         signame1.Text = "Sig1"
         signame2.Text = "Sig2"
         signame3.Text = "Sig3"
@@ -366,6 +368,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub page3_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles page3.CheckedChanged
+        If Not page3.Checked Then Exit Sub
         signame1.Text = "Sig1"
         signame2.Text = "Sig2"
         signame3.Text = "Sig3"
@@ -376,6 +379,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub page4_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles page4.CheckedChanged
+        If Not page4.Checked Then Exit Sub
         signame1.Text = "Sig1"
         signame2.Text = "Sig2"
         signame3.Text = "Sig3"

@@ -436,14 +436,14 @@ errHandler:
     End Sub
 
     Private Sub minimize_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles minimize.CheckedChanged
-        If closeai.Checked = True Then
+        If minimize.Checked = True AndAlso closeai.Checked = True Then
             closeai.Checked = False
 
         End If
     End Sub
 
     Private Sub closeai_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles closeai.CheckedChanged
-        If minimize.Checked = True Then
+        If closeai.Checked = True AndAlso minimize.Checked = True Then
             minimize.Checked = False
 
         End If
