@@ -133,7 +133,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles skipintros.CheckedChanged
-        If skipintros.Checked = True Then
+        ' When the movies are already in backup, as when the form loads with skip intros on, nothing
+        ' is moved again.
+        If skipintros.Checked = True AndAlso Not IO.Directory.Exists(BC2Dir.Text & "Output\win32\movies\backup\") Then
             ' BC2Dir.Text is joined to the relative path with no separator, so it has to end with
             ' a backslash. For example "C:\Games\BC2\" gives
             ' "C:\Games\BC2\Output\win32\movies\dolbydigital.res".
@@ -162,8 +164,7 @@ Partial Public Class Form1
             Dim sw As StreamWriter = File.CreateText(Application.StartupPath + "\Setup.txt")
             sw.Write("BC2Dir=" + BC2DirInfo.Text)
             sw.Write("BC2Documents=" + BC2DocumentsDir.Text)
-            ' In this branch SkipIntro is written as the literal "True". The unchecked branch
-            ' writes whatever skipintrotext holds.
+            ' SkipIntro is written as the literal "True" here and "False" in the unchecked branch.
             sw.Write("SkipIntro=" + "True")
             sw.Write("TeamSpeakDir=" + TeamSpeakDir.Text)
             sw.Write("OSVersion=" & OSVersion.Checked)
@@ -193,7 +194,7 @@ Partial Public Class Form1
             Dim sw2 As StreamWriter = File.CreateText(Application.StartupPath + "\Setup.txt")
             sw2.Write("BC2Dir=" + BC2DirInfo.Text)
             sw2.Write("BC2Documents=" + BC2DocumentsDir.Text)
-            sw2.Write("SkipIntro=" + skipintrotext.Text)
+            sw2.Write("SkipIntro=" + "False")
             sw2.Write("TeamSpeakDir=" + TeamSpeakDir.Text)
             sw2.Write("OSVersion=" & OSVersion.Checked)
             sw2.Close()

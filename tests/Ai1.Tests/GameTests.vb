@@ -22,7 +22,7 @@ Public Class GameTests
     End Sub
 
     <Fact>
-    Public Sub SkipIntrosMovesTheMoviesToBackupAndClearingItPutsThemBack()
+    Public Sub SkipIntrosMovesTheMoviesToBackupStaysOnAtTheNextStartAndClearingItPutsThemBack()
         Dim root As String = NewPlaces()
         Dim movies As String = Path.Combine(root, "game", "Output", "win32", "movies")
         File.WriteAllText(Path.Combine(movies, "dolbydigital.res"), "game's own")
@@ -33,6 +33,12 @@ Public Class GameTests
             Assert.Equal("", File.ReadAllText(Path.Combine(movies, "dolbydigital.res")))
             Assert.False(File.Exists(Path.Combine(Folder, "intro", "ea_logo_hd.res")))
             Assert.Contains("SkipIntro=TrueTeamSpeakDir=", File.ReadAllText(Path.Combine(Folder, "Setup.txt")))
+        End Using
+        Using main As Ai1.Form1 = Started()
+            Assert.True(main.skipintros.Checked)
+            Assert.Empty(Application.OpenForms.OfType(Of Ai1.Form2)())
+            Assert.Equal("1024", main.width2.Text.Trim())
+            Assert.Equal("game's own", File.ReadAllText(Path.Combine(movies, "backup", "dolbydigital.res")))
             main.skipintros.Checked = False
             Assert.Equal("game's own", File.ReadAllText(Path.Combine(movies, "dolbydigital.res")))
             Assert.False(Directory.Exists(Path.Combine(movies, "backup")))
@@ -45,6 +51,7 @@ Public Class GameTests
     Public Sub PlayStartsTheUpdaterWithFullProcessOrMinimizedToTheTray()
         Dim root As String = NewPlaces()
         Dim log As String = Path.Combine(root, "game", "BFBC2Updater.log")
+        File.Delete(log)
         Using main As Ai1.Form1 = Started()
             main.fullprocess.Checked = True
             Raise(main.PlayBC2, "OnClick")
@@ -65,6 +72,7 @@ Public Class GameTests
     Public Sub TeamSpeakSavesTestsAndJoinsWithTheClientForTheSystem()
         Dim root As String = NewPlaces()
         Dim log As String = Path.Combine(root, "teamspeak", "ts3client.log")
+        File.Delete(log)
         Using main As Ai1.Form1 = Started()
             main.TSNickname.Text = "Ace One"
             main.TSTag.Text = "[X]"
@@ -73,6 +81,7 @@ Public Class GameTests
             Assert.Equal({root & "/teamspeak/ exists"}, Answering(Sub() Raise(main.testdir2, "OnClick")))
             main.OSVersion.Checked = True
             Raise(main.ts1join, "OnClick")
+            LogLines(log, 1)
             main.OSVersion.Checked = False
             Raise(main.ts1join, "OnClick")
             Assert.Equal({"ts3client_win64.exe ts3server://203.0.113.10/?port=9103&nickname=%5BX%5DAce%20One",
