@@ -1,12 +1,13 @@
-Imports System.Net
-Imports System.Net.Sockets
-Imports System.Text
-
 ' Stand-in for the three web sites the program calls, which can't be reached here: the server banner
 ' cache, the stats site and the update page. The program's WebClient reaches it as an HTTP proxy on
 ' 127.0.0.1:8099 (http_proxy), so each request line carries the whole address. Its data files lie
 ' beside it: players.txt (one player a line: platform, name, then the text of the stats page) and
 ' update3.html (the update page).
+
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+
 Module WebServer
 
     Sub Main()

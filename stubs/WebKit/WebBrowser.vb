@@ -1,11 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.Remoting
-Imports System.Runtime.Remoting.Activation
-Imports System.Runtime.Remoting.Messaging
-Imports System.Runtime.Remoting.Proxies
-Imports System.Runtime.Remoting.Services
-Imports System.Text.RegularExpressions
-
 ' Stand-in for the browser engine (a renderer, not rebuilt) that Mono's WebBrowser control loads with
 ' MONO_BROWSER_ENGINE=webkit. It draws nothing: Go reads a file or downloads an address, and after
 ' Navigate returns, on the UI thread, it raises LoadStarted, LoadCommited and LoadFinished so that the
@@ -15,6 +7,14 @@ Imports System.Text.RegularExpressions
 ' navigation, its document and the document's body at once. Calls the control makes and this does
 ' not handle get an empty answer. At process exit a call through the proxy fails, so the control that
 ' adds its handlers is kept from its finalizer, which would call Shutdown then.
+
+Imports System.Reflection
+Imports System.Runtime.Remoting
+Imports System.Runtime.Remoting.Activation
+Imports System.Runtime.Remoting.Messaging
+Imports System.Runtime.Remoting.Proxies
+Imports System.Runtime.Remoting.Services
+Imports System.Text.RegularExpressions
 
 ''' <summary>The type Mono's control creates; each new one is an Engine's proxy.</summary>
 <Engine()>
@@ -65,12 +65,11 @@ Public Class Engine
         ElseIf name.StartsWith("add_") Then
             GC.SuppressFinalize(CType(callMessage.Args(0), [Delegate]).Target)
             handlers(name.Substring(4)) = [Delegate].Combine(Handler(name.Substring(4)), CType(callMessage.Args(0), [Delegate]))
-        ElseIf name.StartsWith("remove_") Then
-            handlers(name.Substring(7)) = [Delegate].Remove(Handler(name.Substring(7)), CType(callMessage.Args(0), [Delegate]))
+        ElseIf name = "Load" Then
+            result = True
         ElseIf returnType.IsValueType AndAlso returnType IsNot GetType(Void) Then
             result = Activator.CreateInstance(returnType)
         End If
-        If name = "Load" Then result = True
         Return New ReturnMessage(result, Nothing, 0, callMessage.LogicalCallContext, callMessage)
     End Function
 
