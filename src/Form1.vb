@@ -257,8 +257,9 @@ Partial Public Class Form1
             Do While i < Len(settings.Text)
                 ' In settings.ini each value ends at the first given letter after the key, which
                 ' is the initial of the key that follows it in the file, here the H of HEIGHT. A
-                ' value containing that letter is cut short there. These values are not trimmed,
-                ' so spaces and line breaks before the next key stay in the field.
+                ' value containing that letter is cut short there; Water's ends at the whole name
+                ' MainQuality. These values are not trimmed, so spaces and line breaks before the
+                ' next key stay in the field.
                 If Mid(settings.Text, i, 1) = "H" Then Exit Do
                 i = i + 1
             Loop
@@ -517,7 +518,7 @@ Partial Public Class Form1
             start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
             i = start
             Do While i < Len(settings.Text)
-                If Mid(settings.Text, i, 1) = "M" Then Exit Do
+                If Mid(settings.Text, i, 11) = "MainQuality" Then Exit Do
                 i = i + 1
             Loop
             grabbedtext = Mid(settings.Text, start, i - start)

@@ -11,13 +11,13 @@ Public Class GameTests
         Dim root As String = NewPlaces()
         Using main As Ai1.Form1 = Started()
             main.width2.Text = "1280"
-            main.preset.SelectedItem = "Low"
+            main.preset.SelectedItem = "Medium"
             main.Aniso.Text = "4"
             Assert.Equal({"BC2 Settings Saved"}, Answering(Sub() Raise(main.savesettings, "OnClick")))
         End Using
-        Assert.Contains("Texture=Low", File.ReadAllLines(Path.Combine(root, "documents", "settings.ini")))
+        Assert.Contains("Water=Medium", File.ReadAllLines(Path.Combine(root, "documents", "settings.ini")))
         Using main As Ai1.Form1 = Started()
-            Assert.Equal({"1280", "Low", "Low", "Off", "4"}, {main.width2.Text.Trim(), main.preset.Text.Trim(), main.textures.Text.Trim(), main.bloom.Text.Trim(), main.Aniso.Text.Trim()})
+            Assert.Equal({"1280", "Medium", "Medium", "Medium", "Off", "4"}, {main.width2.Text.Trim(), main.preset.Text.Trim(), main.textures.Text.Trim(), main.water.Text.Trim(), main.bloom.Text.Trim(), main.Aniso.Text.Trim()})
         End Using
     End Sub
 
