@@ -28,9 +28,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Each change draws onto the picture as it stands, so earlier text stays underneath and new
-    ''' text is layered on top. Nothing happens unless the combo holds exactly "Sig1", "Sig2" or
-    ''' "Sig3".
+    ''' Each change draws onto the picture as it stands, after the nickname's band is put back from
+    ''' the sig's own picture, so the earlier nickname is gone and the map and kit stay. Nothing
+    ''' happens unless the combo holds exactly "Sig1", "Sig2" or "Sig3".
     ''' </summary>
     Private Sub NickNameChange_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NickNameChange.TextChanged
         If selectsig.Text = "Sig1" Then
@@ -38,6 +38,7 @@ Partial Public Class Form1
             ' after the text is on it.
             Dim sig As New Bitmap(sig1.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig1, graphic, New Rectangle(10, 10, 390, 20))
 
             ' The nickname sits at the top-left, at (10,10), clear of the map and kit column that
             ' starts at x 280.
@@ -48,6 +49,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig2" Then
             Dim sig As New Bitmap(sig2.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig2, graphic, New Rectangle(10, 10, 390, 20))
 
             graphic.DrawString(NickNameChange.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 10, 10)
             sig2.Image = sig
@@ -56,6 +58,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig3" Then
             Dim sig As New Bitmap(sig3.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig3, graphic, New Rectangle(10, 10, 390, 20))
 
             graphic.DrawString(NickNameChange.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 10, 10)
             sig3.Image = sig
@@ -77,7 +80,7 @@ Partial Public Class Form1
         ' that file untouched.
         If System.IO.File.Exists(savesigloc) Then
             Dim answer As Integer
-            answer = MsgBox("Are You Sure You Want To Overwrite Old Sig?", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.Critical, "Front Page")
+            answer = MsgBox("Are You Sure You Want To Overwrite Old Sig?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Front Page")
             If answer = vbYes Then
                 ' The old file is deleted before the new image is saved.
                 System.IO.File.Delete(savesigloc)
@@ -88,7 +91,7 @@ Partial Public Class Form1
 
         Dim loaded As Image
         If selectsig.Text = "Sig1" Then
-            sig1.Image.Save("C:\" & savesigname.Text & ".jpg")
+            sig1.Image.Save("C:\" & savesigname.Text & ".jpg", Imaging.ImageFormat.Jpeg)
 
             ' Reading the file back as an image throws if what was written cannot be loaded.
             ' Disposing it straight away releases the hold on the file.
@@ -100,7 +103,7 @@ Partial Public Class Form1
 
         If selectsig.Text = "Sig2" Then
 
-            sig2.Image.Save("C:\" & savesigname.Text & ".jpg")
+            sig2.Image.Save("C:\" & savesigname.Text & ".jpg", Imaging.ImageFormat.Jpeg)
 
             loaded = Image.FromFile("C:\" & savesigname.Text & ".jpg")
             loaded.Dispose()
@@ -109,7 +112,7 @@ Partial Public Class Form1
         End If
 
         If selectsig.Text = "Sig3" Then
-            sig3.Image.Save("C:\" & savesigname.Text & ".jpg")
+            sig3.Image.Save("C:\" & savesigname.Text & ".jpg", Imaging.ImageFormat.Jpeg)
 
             loaded = Image.FromFile("C:\" & savesigname.Text & ".jpg")
             loaded.Dispose()
@@ -117,6 +120,16 @@ Partial Public Class Form1
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts an area of the sig's own picture, read again from its file, back onto the copy that
+    ''' graphic draws on, so that the text drawn there before is gone.
+    ''' </summary>
+    Private Sub ClearSigArea(ByVal sig As PictureBox, ByVal graphic As Graphics, ByVal area As Rectangle)
+        Using original As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(sig.ImageLocation)))
+            graphic.DrawImage(original, area, area, GraphicsUnit.Pixel)
+        End Using
     End Sub
 
 
@@ -131,6 +144,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig1" Then
             Dim sig As New Bitmap(sig1.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig1, graphic, New Rectangle(280, 45, 120, 20))
 
             ' The map name is drawn at y 45, just below its 10-point caption at y 35.
             graphic.DrawString(FavMap.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 280, 45)
@@ -140,6 +154,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig2" Then
             Dim sig As New Bitmap(sig2.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig2, graphic, New Rectangle(280, 45, 120, 20))
 
             graphic.DrawString(FavMap.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 280, 45)
             sig2.Image = sig
@@ -148,6 +163,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig3" Then
             Dim sig As New Bitmap(sig3.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig3, graphic, New Rectangle(280, 45, 120, 20))
 
             graphic.DrawString(FavMap.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 280, 45)
             sig3.Image = sig
@@ -193,6 +209,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig1" Then
             Dim sig As New Bitmap(sig1.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig1, graphic, New Rectangle(280, 75, 120, 20))
 
             ' The kit name is drawn at y 75, under its caption at y 65, in the same column as the
             ' map.
@@ -203,6 +220,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig2" Then
             Dim sig As New Bitmap(sig2.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig2, graphic, New Rectangle(280, 75, 120, 20))
 
             graphic.DrawString(favkit.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 280, 75)
             sig2.Image = sig
@@ -211,6 +229,7 @@ Partial Public Class Form1
         If selectsig.Text = "Sig3" Then
             Dim sig As New Bitmap(sig3.Image)
             Dim graphic As Graphics = Graphics.FromImage(sig)
+            ClearSigArea(sig3, graphic, New Rectangle(280, 75, 120, 20))
 
             graphic.DrawString(favkit.Text, New Font("Arial", 12, FontStyle.Regular), Brushes.Black, 280, 75)
             sig3.Image = sig
@@ -245,11 +264,11 @@ Partial Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         Dim Find As Object = "SCORE"
-        ' InStr returns the 1-based position of "SCORE", or 0 when it is absent, so only a nonzero
-        ' result enters this branch.
-        If InStr(UCase(web.Text), Find, CompareMethod.Text) Then
-            ' Upper-casing the page text lets the match find "Score" or "score" as well.
-            Dim Pos As Object = InStr(UCase(web.Text), Find)
+        ' Only the total score's label, in any case, enters this branch; the labels of the team,
+        ' squad, objective and vehicle scores do not.
+        If Regex.IsMatch(web.Text, TotalScoreLabel, RegexOptions.IgnoreCase) Then
+            ' Pos is the 1-based position of that label.
+            Dim Pos As Object = Regex.Match(web.Text, TotalScoreLabel, RegexOptions.IgnoreCase).Index + 1
             ' The number is read from one character past the end of "SCORE". For "Score: 12345",
             ' Pos is 1 and Mid starts at 7, giving " 12345". Val skips the leading space and stops
             ' at the first non-digit, so the result is 12345. If no digits follow, Val gives 0.

@@ -1,10 +1,13 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>The total score's label, not the end of another score's label.</summary>
+    Private Const TotalScoreLabel As String = "(?<!(Team|Squad|Objective|Vehicle) )SCORE:"
+
     ''' <summary>
-    ''' Every label below is handled the same way: find it, copy the characters after it up to the
-    ''' next space, and write them to one field. A field whose label is absent from the page keeps
-    ''' whatever text it had before.
+    ''' Every label below is handled the same way: find it, copy the characters after it, past any
+    ''' white space that follows the label, up to the next space or line break, and write them to
+    ''' one field. A field whose label is absent from the page keeps whatever text it had before.
     ''' </summary>
     Private Sub WebBrowser1_DocumentCompleted(sender As System.Object, e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
         ' These are declared As Object, so the comparisons and arithmetic on them below are
@@ -20,22 +23,21 @@ Partial Public Class Form1
         web.Text = pageText
 
         searchText = "SCORE:"
-        ' InStr here ignores case and returns the first match, so "SCORE:" also matches the end of
-        ' "Team Score:", "Squad Score:", "Objective Score:" or "Vehicle Score:", whichever comes
-        ' first in the page text. A return of 0 means the label is absent and the block is
-        ' skipped.
-        If InStr(web.Text, searchText, CompareMethod.Text) Then
-            ' The value starts right after the label. For example, "SCORE:" found at 10 has length
-            ' 6, which gives beginPos 16. If a space directly follows the label, the scan stops at
-            ' once and the result is empty.
-            beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
+        ' The match ignores case and skips the end of "Team Score:", "Squad Score:", "Objective
+        ' Score:" and "Vehicle Score:", wherever they stand in the page text. When the label is
+        ' absent the block is skipped.
+        Dim totalScore As Match = Regex.Match(web.Text, TotalScoreLabel, RegexOptions.IgnoreCase)
+        If totalScore.Success Then
+            ' The value starts after the label. For example, "SCORE:" found at 10 has length 6,
+            ' which gives beginPos 16; white space there is passed over before the value.
+            beginPos = totalScore.Index + 1 + Len(searchText)
             currentPos = beginPos
 
-            ' Only a space character ends the value; tabs and line breaks in the inner text do
-            ' not.
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            ' A space, tab or line break ends the value.
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -52,9 +54,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -69,9 +72,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -86,9 +90,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -103,9 +108,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -120,9 +126,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -137,9 +144,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -154,9 +162,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -172,9 +181,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -190,9 +200,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -208,9 +219,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -226,9 +238,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -244,9 +257,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -262,9 +276,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -279,9 +294,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -297,9 +313,10 @@ Partial Public Class Form1
             beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
             currentPos = beginPos
 
-            While currentPos < Len(web.Text)
-                If Mid(web.Text, currentPos, 1) = " " Then
-                    Exit While
+            While currentPos <= Len(web.Text)
+                If Mid(web.Text, currentPos, 1).Trim() = "" Then
+                    If currentPos > beginPos Then Exit While
+                    beginPos = beginPos + 1
                 End If
                 currentPos = currentPos + 1
             End While
@@ -309,14 +326,13 @@ Partial Public Class Form1
 
         End If
 
-        ' Any occurrence of "Error" in the page text shows this message, ignoring case and even
-        ' inside a longer word. It appears even when stats fields were filled above. The text
-        ' after "Error" up to the next space is appended with no separator.
+        ' The word "Error", with that case and standing alone, shows this message. The text after
+        ' it up to the next space is appended with no separator.
         searchText = "Error"
-        If InStr(web.Text, searchText, CompareMethod.Text) Then
+        If Regex.IsMatch(web.Text, "\b" & searchText & "\b") Then
 
 
-            beginPos = InStr(web.Text, searchText, CompareMethod.Text) + Len(searchText)
+            beginPos = Regex.Match(web.Text, "\b" & searchText & "\b").Index + 1 + Len(searchText)
             currentPos = beginPos
 
             While currentPos < Len(web.Text)

@@ -509,22 +509,22 @@ errHandler:
 
     Private Sub documentsbrowser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles documentsbrowser.Click
         If FolderBrowse.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' set BC2Documents
-            BC2DocumentsDir.Text = FolderBrowse.SelectedPath
+            ' set BC2Documents, ending with the separator that the joins with file names need
+            BC2DocumentsDir.Text = FolderBrowse.SelectedPath & Path.DirectorySeparatorChar
         End If
     End Sub
 
     Private Sub bc2browser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bc2browser.Click
         If FolderBrowse.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' set BC2Dir
-            BC2DirInfo.Text = FolderBrowse.SelectedPath
+            BC2DirInfo.Text = FolderBrowse.SelectedPath & Path.DirectorySeparatorChar
         End If
     End Sub
 
     Private Sub tsbrowser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbrowser.Click
         If FolderBrowse.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' set TeamSpeakDir
-            TeamSpeakDir.Text = FolderBrowse.SelectedPath
+            TeamSpeakDir.Text = FolderBrowse.SelectedPath & Path.DirectorySeparatorChar
         End If
 
     End Sub

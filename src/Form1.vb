@@ -102,12 +102,13 @@ Partial Public Class Form1
             Dim grabbedtext As String
             start = InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
             i = start
-            Do While i < Len(setupinfo.Text)
-                ' Its value ends at the first space rather than at another key's name.
+            Do While i <= Len(setupinfo.Text)
+                ' Its value ends at the first space or at the end of the text rather than at another
+                ' key's name.
                 If Mid(setupinfo.Text, i, 1) = " " Then Exit Do
                 i = i + 1
             Loop
-            grabbedtext = Mid(setupinfo.Text, start, i)
+            grabbedtext = Mid(setupinfo.Text, start, i - start)
             ' Assigning a string to Checked converts it to Boolean. "True", "False" or a number
             ' convert; any other text raises an error that jumps to the current On Error label.
             OSVersion.Checked = Trim(grabbedtext)
@@ -121,7 +122,7 @@ Partial Public Class Form1
         ' value raises an error here.
         skipintros.Checked = skipintrotext.Text
         ' From here errors jump to label 1, so a failing movie folder check still goes on to read
-        ' the launch options. This handler stays in force for the rest of the method, so a missing
+        ' the launch options. After label 1 a failing statement is skipped, so a missing
         ' setup-related file after this point no longer opens the setup form.
         On Error GoTo 1
         Dim moviedir As String
@@ -132,6 +133,7 @@ Partial Public Class Form1
             skipintros.Checked = True
         End If
 1:
+        On Error Resume Next
         Dim LaunchOptionsinfofile As String
 
         ' The launch options use the same scan, each value ending where the next key's name
@@ -153,8 +155,8 @@ Partial Public Class Form1
                 i = i + 1
             Loop
             grabbedtext = Mid(LaunchOptionsInfo.Text, start, i - start)
-            ' Converted to Boolean as with OSVersion; non-Boolean text raises an error and jumps
-            ' to label 1.
+            ' Converted to Boolean as with OSVersion; non-Boolean text raises an error, and the
+            ' box keeps its state.
             closeai.Checked = Trim(grabbedtext)
         End If
         lookforplayername = "minimize="
@@ -178,13 +180,13 @@ Partial Public Class Form1
             Dim grabbedtext As String
             start = InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
             i = start
-            Do While i < Len(LaunchOptionsInfo.Text)
-                ' The last launch option ends at the first space rather than at another key's
-                ' name.
+            Do While i <= Len(LaunchOptionsInfo.Text)
+                ' The last launch option ends at the first space or at the end of the text rather
+                ' than at another key's name.
                 If Mid(LaunchOptionsInfo.Text, i, 1) = " " Then Exit Do
                 i = i + 1
             Loop
-            grabbedtext = Mid(LaunchOptionsInfo.Text, start, i)
+            grabbedtext = Mid(LaunchOptionsInfo.Text, start, i - start)
             fullprocess.Checked = Trim(grabbedtext)
         End If
         'End of LaunchOptions setup file.
@@ -216,13 +218,13 @@ Partial Public Class Form1
             Dim grabbedtext As String
             start = InStr(TSsetupInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
             i = start
-            Do While i < Len(TSsetupInfo.Text)
+            Do While i <= Len(TSsetupInfo.Text)
                 ' The tag ends at the first space, so a tag with a space keeps only its first
                 ' word.
                 If Mid(TSsetupInfo.Text, i, 1) = " " Then Exit Do
                 i = i + 1
             Loop
-            grabbedtext = Mid(TSsetupInfo.Text, start, i)
+            grabbedtext = Mid(TSsetupInfo.Text, start, i - start)
             TSTag.Text = Trim(grabbedtext)
         End If
         'End Of TeamSpeak Setup.
@@ -615,8 +617,9 @@ Partial Public Class Form1
             Dim grabbedtext As String
             start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
             i = start
-            Do While i < Len(settings.Text)
-                If Mid(settings.Text, i, 1) = "" Then Exit Do
+            Do While i <= Len(settings.Text)
+                ' The last value ends at the line break after it or at the end of the text.
+                If Mid(settings.Text, i, 1).Trim() = "" Then Exit Do
                 i = i + 1
             Loop
             grabbedtext = Mid(settings.Text, start, i - start)

@@ -81,21 +81,22 @@ Public Class Form2
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles documentsbrowser.Click
         Dim result As DialogResult = FolderBrowse.ShowDialog()
         If (result = DialogResult.OK) Then
-            BC2DocumentsDir.Text = FolderBrowse.SelectedPath
+            ' The folder ends with the separator that the joins with file names need.
+            BC2DocumentsDir.Text = FolderBrowse.SelectedPath & Path.DirectorySeparatorChar
         End If
     End Sub
 
     Private Sub bc2browser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bc2browser.Click
         Dim result As DialogResult = FolderBrowse.ShowDialog()
         If (result = DialogResult.OK) Then
-            BC2Dir.Text = FolderBrowse.SelectedPath
+            BC2Dir.Text = FolderBrowse.SelectedPath & Path.DirectorySeparatorChar
         End If
     End Sub
 
     Private Sub tsbrowser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbrowser.Click
         Dim result As DialogResult = FolderBrowse.ShowDialog()
         If (result = DialogResult.OK) Then
-            TeamSpeakDir.Text = FolderBrowse.SelectedPath
+            TeamSpeakDir.Text = FolderBrowse.SelectedPath & Path.DirectorySeparatorChar
 
         End If
     End Sub

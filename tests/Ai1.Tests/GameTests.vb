@@ -90,4 +90,27 @@ Public Class GameTests
             Assert.Equal({"Please enter the location of your Teamspeak."}, Answering(Sub() Raise(main.ts1join, "OnClick")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AFolderChosenWithBrowseGetsTheTrailingSeparatorThatJoinNeeds()
+        Dim root As String = NewPlaces()
+        Dim log As String = Path.Combine(root, "teamspeak", "ts3client.log")
+        File.Delete(log)
+        Using main As Ai1.Form1 = Started()
+            main.TeamSpeakDir.Text = ""
+            main.FolderBrowse.SelectedPath = Path.Combine(root, "teamspeak")
+            Dim timer As New Timer With {.Interval = 20}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(open) open.Modal AndAlso open.Visible).ToList()
+                        dialog.DialogResult = DialogResult.OK
+                    Next
+                End Sub
+            timer.Start()
+            Raise(main.tsbrowser, "OnClick")
+            timer.Dispose()
+            Raise(main.ts1join, "OnClick")
+            Assert.Equal({"ts3client_win32.exe ts3server://203.0.113.10/?port=9103&nickname="}, LogLines(log, 1))
+        End Using
+    End Sub
 End Class

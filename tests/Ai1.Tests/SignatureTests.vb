@@ -38,6 +38,23 @@ Public Class SignatureTests
     End Sub
 
     <Fact>
+    Public Sub ANewNicknameMapOrKitReplacesTheOldOneOnTheSig()
+        NewPlaces()
+        Using main As Ai1.Form1 = Started()
+            main.selectsig.Text = "Sig1"
+            main.NickNameChange.Text = "Ace Of Spades"
+            main.NickNameChange.Text = "Ace"
+            main.FavMap.SelectedIndex = 3
+            main.FavMap.SelectedIndex = 1
+            main.favkit.SelectedIndex = 3
+            main.favkit.SelectedIndex = 2
+            Assert.True(Blank(main.sig1.Image, 50, 10, 200, 20))
+            Assert.True(Blank(main.sig1.Image, 370, 45, 30, 50))
+            Assert.False(Blank(main.sig1.Image, 280, 35, 60, 10))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveAsksForASigThenWritesTheJpgAndAsksBeforeOverwriting()
         NewPlaces()
         Dim saved As String = "C:\ai1-test-sig.jpg"

@@ -26,6 +26,24 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub TextAfterTheLastValuesAndABadOrMissingFileLeaveTheRestOfTheStart()
+        Dim root As String = NewPlaces()
+        File.AppendAllText(Path.Combine(Folder, "Setup.txt"), " (64-bit off)")
+        File.WriteAllText(Path.Combine(Folder, "launchoptions.txt"), "closeai=Falseminimize=Truefullprocess=True (saved)")
+        Using main As Ai1.Form1 = Started()
+            Assert.Empty(Application.OpenForms.OfType(Of Ai1.Form2)())
+            Assert.True(main.fullprocess.Checked)
+            Assert.Equal("1024", main.width2.Text.Trim())
+        End Using
+        File.WriteAllText(Path.Combine(Folder, "launchoptions.txt"), "closeai=Yesminimize=Truefullprocess=True")
+        File.Delete(Path.Combine(root, "documents", "settings.ini"))
+        Using main As Ai1.Form1 = Started()
+            Assert.True(main.minimize.Checked)
+            Assert.Equal(New Size(350, 20), main.ts1.Image.Size)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FirstStartOpensTheSetupFormWithDefaultFolders()
         NewPlaces()
         File.Delete(Path.Combine(Folder, "Setup.txt"))

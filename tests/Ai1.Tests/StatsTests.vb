@@ -27,6 +27,23 @@ Public Class StatsTests
     End Sub
 
     <Fact>
+    Public Sub APageWithASpaceAfterEachLabelAndTheTeamScoreFirstFillsTheFieldsAndTheTotalScore()
+        NewPlaces()
+        Using main As Ai1.Form1 = Started()
+            GetStats(main, main.pc, "RifleRita")
+            Assert.Equal({"3120400", "15020", "812000", "402000", "2h"}, {main.TextBox1.Text, main.TextBox2.Text, main.TextBox6.Text, main.TextBox7.Text, main.nextstats.Text})
+            Raise(main.Button6, "OnClick")
+            Assert.Equal("Total Score 3120400", main.statsscore.Text)
+            Dim page As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+            File.WriteAllText(page, "Score: 11299017" & vbCrLf & "Kills:" & vbTab & "53214" & vbCrLf & "Deaths: 30111" & vbCrLf)
+            main.web.Text = ""
+            main.WebBrowser1.Navigate(page)
+            Pump(Function() main.web.Text <> "")
+            Assert.Equal({"11299017", "53214", "30111"}, {main.TextBox1.Text, main.TextBox2.Text, main.TextBox3.Text})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AnEmptyNameAsksForOneAndAnUnknownPlayerIsNotFound()
         NewPlaces()
         Using main As Ai1.Form1 = Started()
