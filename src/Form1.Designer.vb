@@ -264,5 +264,6 @@ Partial Class Form1
     Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
     Friend WithEvents Label48 As System.Windows.Forms.Label
     Friend WithEvents LaunchOptionsInfo As System.Windows.Forms.TextBox
+    Public WithEvents GroupBox7 As System.Windows.Forms.GroupBox
 
 End Class
