@@ -188,9 +188,9 @@ Partial Class Form1
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents ToolStrip As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripDrop As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label16 As System.Windows.Forms.Label
-    Friend WithEvents ExitToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
     Friend WithEvents link4 As System.Windows.Forms.PictureBox
     Friend WithEvents link1 As System.Windows.Forms.PictureBox

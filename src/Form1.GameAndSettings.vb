@@ -132,7 +132,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles skipintros.CheckedChanged
+    Private Sub skipintros_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles skipintros.CheckedChanged
         ' When the movies are already in backup, as when the form loads with skip intros on, nothing
         ' is moved again.
         If skipintros.Checked = True AndAlso Not IO.Directory.Exists(BC2Dir.Text & "Output\win32\movies\backup\") Then
@@ -286,12 +286,12 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         My.Forms.AboutBox1.Show()
 
     End Sub
 
-    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem1.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         End
     End Sub
 

@@ -258,8 +258,8 @@ Partial Class Form1
         Me.ToolStrip = New System.Windows.Forms.ToolStrip()
         Me.ToolStripDrop = New System.Windows.Forms.ToolStripDropDownButton()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label16 = New System.Windows.Forms.Label()
         Me.GroupBox14 = New System.Windows.Forms.GroupBox()
         Me.systemtray = New System.Windows.Forms.NotifyIcon(Me.components)
@@ -2761,7 +2761,7 @@ Partial Class Form1
         'ToolStripDrop
         '
         Me.ToolStripDrop.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDrop.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ExitToolStripMenuItem, Me.ExitToolStripMenuItem1})
+        Me.ToolStripDrop.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.AboutToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ToolStripDrop.Image = CType(resources.GetObject("ToolStripDrop.Image"), System.Drawing.Image)
         Me.ToolStripDrop.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDrop.Name = "ToolStripDrop"
@@ -2774,17 +2774,17 @@ Partial Class Form1
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
         Me.ToolStripMenuItem1.Text = "Support Forums"
         '
+        'AboutToolStripMenuItem
+        '
+        Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
+        Me.AboutToolStripMenuItem.Text = "About"
+        '
         'ExitToolStripMenuItem
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(161, 22)
-        Me.ExitToolStripMenuItem.Text = "About"
-        '
-        'ExitToolStripMenuItem1
-        '
-        Me.ExitToolStripMenuItem1.Name = "ExitToolStripMenuItem1"
-        Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(161, 22)
-        Me.ExitToolStripMenuItem1.Text = "Exit"
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'Label16
         '

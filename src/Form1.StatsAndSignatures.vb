@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles getstats.Click
+    Private Sub getstats_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles getstats.Click
         loading.Visible = True
         ' The three radio buttons pick which stats path is opened: pc, ps3 or 360. If none is
         ' checked, no page is opened.
@@ -32,7 +32,7 @@ Partial Public Class Form1
     ''' the sig's own picture, so the earlier nickname is gone and the map and kit stay. Nothing
     ''' happens unless the combo holds exactly "Sig1", "Sig2" or "Sig3".
     ''' </summary>
-    Private Sub NickNameChange_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NickNameChange.TextChanged
+    Private Sub NickNameChange_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NickNameChange.TextChanged
         If selectsig.Text = "Sig1" Then
             ' The bitmap is copied before drawing, and the copy replaces the shown image only
             ' after the text is on it.

@@ -406,10 +406,9 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Despite its name, this handles accept.Click. It loads the chat page from the images folder
-    ''' beside the executable.
+    ''' Loads the chat page from the images folder beside the executable.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles accept.Click
+    Private Sub accept_Click(sender As System.Object, e As System.EventArgs) Handles accept.Click
         livechat.Navigate(Application.StartupPath + "\images\bc2chat.html")
 
     End Sub

@@ -78,7 +78,7 @@ Public Class Form2
     End Sub
 
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles documentsbrowser.Click
+    Private Sub documentsbrowser_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles documentsbrowser.Click
         Dim result As DialogResult = FolderBrowse.ShowDialog()
         If (result = DialogResult.OK) Then
             ' The folder ends with the separator that the joins with file names need.

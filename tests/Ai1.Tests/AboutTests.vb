@@ -4,7 +4,7 @@ Public Class AboutTests
     <Fact>
     Public Sub AboutMenuShowsTitleAndVersionAndOkClosesIt()
         Using main As New Ai1.Form1()
-            Raise(main.ExitToolStripMenuItem, "OnClick")
+            Raise(main.AboutToolStripMenuItem, "OnClick")
             Dim about As Ai1.AboutBox1 = Application.OpenForms.OfType(Of Ai1.AboutBox1)().Single()
             Assert.Equal("Ai1", about.LabelTitle.Text)
             Assert.Equal("Version 1.3.1.0", about.LabelVersion.Text)
