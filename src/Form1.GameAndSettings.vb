@@ -5,40 +5,38 @@ Partial Public Class Form1
     Private Sub gameinfo_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles gameinfo.DocumentCompleted
         Dim ReadPage As String = gameinfo.Document.Body.InnerText
 
-        'Step 1: Take a look at the codes on the web page.
-
-        Dim E1 As Object
+        Dim start As Object
         Dim i As Object
-        Dim L1 As Object
-        Dim S1 As Object
+        Dim searchText As Object
+        Dim grabbedtext As Object
         gameinfo2.Text = ReadPage
 
-        L1 = "<CurrentVersion>"
+        searchText = "<CurrentVersion>"
         ' InStr returns 0 when the tag is absent, which VB treats as False, so the label keeps its
         ' previous text. CompareMethod.Text makes the tag match ignore case.
-        If InStr(gameinfo2.Text, L1, CompareMethod.Text) Then
-            ' E1 is the first character after the tag. A tag found at position 1 with Len 16 gives
-            ' E1 = 17. The scan below stops at the next "<", so S1 is the text between this tag
-            ' and whatever tag follows it.
-            E1 = InStr(gameinfo2.Text, L1, CompareMethod.Text) + Len(L1)
-            i = E1
+        If InStr(gameinfo2.Text, searchText, CompareMethod.Text) Then
+            ' start is the first character after the tag. A tag found at position 1 with Len 16
+            ' gives start = 17. The scan below stops at the next "<", so grabbedtext is the text
+            ' between this tag and whatever tag follows it.
+            start = InStr(gameinfo2.Text, searchText, CompareMethod.Text) + Len(searchText)
+            i = start
             Do While i < Len(gameinfo2.Text)
                 If Mid(gameinfo2.Text, i, 1) = "<" Then Exit Do
                 i = i + 1
             Loop
-            S1 = Mid(gameinfo2.Text, E1, i - E1)
-            gameversion.Text = "Game Version: " & S1
+            grabbedtext = Mid(gameinfo2.Text, start, i - start)
+            gameversion.Text = "Game Version: " & grabbedtext
         End If
-        L1 = "<PatcherVersion>"
-        If InStr(gameinfo2.Text, L1, CompareMethod.Text) Then
-            E1 = InStr(gameinfo2.Text, L1, CompareMethod.Text) + Len(L1)
-            i = E1
+        searchText = "<PatcherVersion>"
+        If InStr(gameinfo2.Text, searchText, CompareMethod.Text) Then
+            start = InStr(gameinfo2.Text, searchText, CompareMethod.Text) + Len(searchText)
+            i = start
             Do While i < Len(gameinfo2.Text)
                 If Mid(gameinfo2.Text, i, 1) = "<" Then Exit Do
                 i = i + 1
             Loop
-            S1 = Mid(gameinfo2.Text, E1, i - E1)
-            patchversion.Text = "Patcher Version: " & S1
+            grabbedtext = Mid(gameinfo2.Text, start, i - start)
+            patchversion.Text = "Patcher Version: " & grabbedtext
         End If
 
     End Sub
@@ -49,8 +47,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click
-        Dim DonateWebsite As String = "https://twitter.com/ExampleGameTool"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "https://twitter.com/ExampleGameTool"
+        System.Diagnostics.Process.Start(Website)
     End Sub
 
     ''' <summary>
@@ -72,10 +70,10 @@ Partial Public Class Form1
     Private Sub savesettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles savesettings.Click
         ' BC2Documents.Text is joined to the file name directly, so it must end with a path
         ' separator.
-        Dim folder As String = BC2Documents.Text & "settings.ini"
-        If File.Exists(folder) Then
+        Dim settingsfile As String = BC2Documents.Text & "settings.ini"
+        If File.Exists(settingsfile) Then
             ' Delete the file.
-            File.Delete(folder)
+            File.Delete(settingsfile)
             ' This message appears only when an existing settings.ini was replaced. A first save
             ' writes the file without it.
             MsgBox("BC2 Settings Saved")
@@ -124,8 +122,6 @@ Partial Public Class Form1
         ' Yes ends the process with End, which stops at once without raising the form's closing
         ' events. No returns and leaves the form open.
         If msg = vbYes Then
-            Dim result As String
-            result = Label16.Text.Substring(0, Label16.Text.Length - 1)
             End
         Else
             Exit Sub
@@ -281,8 +277,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub comunity1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comunity1.Click
-        Dim DonateWebsite As String = "http://community.example"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "http://community.example"
+        System.Diagnostics.Process.Start(Website)
 
     End Sub
 
@@ -296,28 +292,28 @@ Partial Public Class Form1
     End Sub
 
     Private Sub link1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link1.Click
-        Dim DonateWebsite As String = "http://www.badcompany2.ea.com"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "http://www.badcompany2.ea.com"
+        System.Diagnostics.Process.Start(Website)
     End Sub
 
     Private Sub link2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link2.Click
-        Dim DonateWebsite As String = "http://www.ea.com"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "http://www.ea.com"
+        System.Diagnostics.Process.Start(Website)
     End Sub
 
     Private Sub link3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link3.Click
-        Dim DonateWebsite As String = "http://www.pbbans.com/mbi-overview-bfbc2-ov36.html"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "http://www.pbbans.com/mbi-overview-bfbc2-ov36.html"
+        System.Diagnostics.Process.Start(Website)
     End Sub
 
     Private Sub link4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles link4.Click
-        Dim DonateWebsite As String = "http://www.evenbalance.com/index.php?page=support-bc2.php"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "http://www.evenbalance.com/index.php?page=support-bc2.php"
+        System.Diagnostics.Process.Start(Website)
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        Dim DonateWebsite As String = "http://community.example/e107_plugins/forum/forum_viewforum.php?36"
-        System.Diagnostics.Process.Start(DonateWebsite)
+        Dim Website As String = "http://community.example/e107_plugins/forum/forum_viewforum.php?36"
+        System.Diagnostics.Process.Start(Website)
     End Sub
 
     Private Sub preset_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles preset.SelectedIndexChanged

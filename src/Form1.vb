@@ -23,7 +23,7 @@ Partial Public Class Form1
         ' settings.ini.
         On Error GoTo 4
         Dim setupfile As String
-        Dim SetupFile2 As String
+        Dim TSSetupFile As String
         setupfile = Application.StartupPath & "\Setup.txt"
         Dim sr5 As IO.StreamReader
         sr5 = New IO.StreamReader(setupfile)
@@ -33,15 +33,15 @@ Partial Public Class Form1
         ' Each setup value is the text after "Key=" up to where the next key's name begins. The
         ' file must therefore keep the keys in this order: BC2Dir, BC2Documents, SkipIntro,
         ' TeamSpeakDir, OSVersion.
-        Dim lookforplayername As String = "BC2Dir="
-        If InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        Dim searchText As String = "BC2Dir="
+        If InStr(setupinfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
             ' InStr is 1-based and, with CompareMethod.Text, ignores case. For "BC2Dir=C:\Game\
             ' BC2Documents=..." start is 1 + 7 = 8, and the scan stops at 17, where "BC2Documents"
             ' begins. Mid(text, 8, 9) gives "C:\Game\ ", which trims to "C:\Game\".
-            start = InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(setupinfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(setupinfo.Text)
                 If Mid(setupinfo.Text, i, 12) = "BC2Documents" Then Exit Do
@@ -51,12 +51,12 @@ Partial Public Class Form1
             BC2Dir.Text = Trim(grabbedtext)
             BC2DirInfo.Text = Trim(grabbedtext)
         End If
-        lookforplayername = "BC2Documents="
-        If InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "BC2Documents="
+        If InStr(setupinfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(setupinfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(setupinfo.Text)
                 If Mid(setupinfo.Text, i, 9) = "SkipIntro" Then Exit Do
@@ -66,12 +66,12 @@ Partial Public Class Form1
             BC2Documents.Text = Trim(grabbedtext)
             BC2DocumentsDir.Text = Trim(grabbedtext)
         End If
-        lookforplayername = "SkipIntro="
-        If InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "SkipIntro="
+        If InStr(setupinfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(setupinfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(setupinfo.Text)
                 If Mid(setupinfo.Text, i, 12) = "TeamSpeakDir" Then Exit Do
@@ -80,12 +80,12 @@ Partial Public Class Form1
             grabbedtext = Mid(setupinfo.Text, start, i - start)
             skipintrotext.Text = Trim(grabbedtext)
         End If
-        lookforplayername = "TeamSpeakDir="
-        If InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "TeamSpeakDir="
+        If InStr(setupinfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(setupinfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(setupinfo.Text)
                 If Mid(setupinfo.Text, i, 9) = "OSVersion" Then Exit Do
@@ -95,12 +95,12 @@ Partial Public Class Form1
             TeamSpeakDir.Text = Trim(grabbedtext)
         End If
 
-        lookforplayername = "OSVersion="
-        If InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "OSVersion="
+        If InStr(setupinfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(setupinfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(setupinfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i <= Len(setupinfo.Text)
                 ' Its value ends at the first space or at the end of the text rather than at another
@@ -143,12 +143,12 @@ Partial Public Class Form1
         sr3 = New IO.StreamReader(LaunchOptionsinfofile)
         LaunchOptionsInfo.Text = sr3.ReadToEnd()
         sr3.Close()
-        lookforplayername = "closeai="
-        If InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "closeai="
+        If InStr(LaunchOptionsInfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(LaunchOptionsInfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(LaunchOptionsInfo.Text)
                 If Mid(LaunchOptionsInfo.Text, i, 8) = "minimize" Then Exit Do
@@ -159,12 +159,12 @@ Partial Public Class Form1
             ' box keeps its state.
             closeai.Checked = Trim(grabbedtext)
         End If
-        lookforplayername = "minimize="
-        If InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "minimize="
+        If InStr(LaunchOptionsInfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(LaunchOptionsInfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(LaunchOptionsInfo.Text)
                 If Mid(LaunchOptionsInfo.Text, i, 11) = "fullprocess" Then Exit Do
@@ -173,12 +173,12 @@ Partial Public Class Form1
             grabbedtext = Mid(LaunchOptionsInfo.Text, start, i - start)
             minimize.Checked = Trim(grabbedtext)
         End If
-        lookforplayername = "fullprocess="
-        If InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "fullprocess="
+        If InStr(LaunchOptionsInfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(LaunchOptionsInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(LaunchOptionsInfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i <= Len(LaunchOptionsInfo.Text)
                 ' The last launch option ends at the first space or at the end of the text rather
@@ -190,19 +190,19 @@ Partial Public Class Form1
             fullprocess.Checked = Trim(grabbedtext)
         End If
         'End of LaunchOptions setup file.
-        SetupFile2 = Application.StartupPath & "\TSSetup.txt"
+        TSSetupFile = Application.StartupPath & "\TSSetup.txt"
         Dim sr4 As IO.StreamReader
-        sr4 = New IO.StreamReader(SetupFile2)
+        sr4 = New IO.StreamReader(TSSetupFile)
         TSsetupInfo.Text = sr4.ReadToEnd()
         sr4.Close()
         ' The nickname ends where "TSTag" begins, so a nickname that itself contains "TSTag" is
         ' cut at that point.
-        lookforplayername = "TSNickname="
-        If InStr(TSsetupInfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "TSNickname="
+        If InStr(TSsetupInfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(TSsetupInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(TSsetupInfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(TSsetupInfo.Text)
                 If Mid(TSsetupInfo.Text, i, 5) = "TSTag" Then Exit Do
@@ -211,12 +211,12 @@ Partial Public Class Form1
             grabbedtext = Mid(TSsetupInfo.Text, start, i - start)
             TSNickname.Text = Trim(grabbedtext)
         End If
-        lookforplayername = "TSTag="
-        If InStr(TSsetupInfo.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "TSTag="
+        If InStr(TSsetupInfo.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(TSsetupInfo.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(TSsetupInfo.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i <= Len(TSsetupInfo.Text)
                 ' The tag ends at the first space, so a tag with a space keeps only its first
@@ -249,12 +249,12 @@ Partial Public Class Form1
         sr.Close()
 
         gameinfo.Navigate(BC2Dir.Text + "InstallationData.xml")
-        lookforplayername = "WIDTH="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "WIDTH="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 ' In settings.ini each value ends at the first given letter after the key, which
@@ -268,12 +268,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             width2.Text = grabbedtext
         End If
-        lookforplayername = "HEIGHT="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "HEIGHT="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "F" Then Exit Do
@@ -282,12 +282,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             Height2.Text = grabbedtext
         End If
-        lookforplayername = "FULLSCREEN="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "FULLSCREEN="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "R" Then Exit Do
@@ -296,12 +296,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             fullscreen.Text = grabbedtext
         End If
-        lookforplayername = "RefreshRate="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "RefreshRate="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "V" Then Exit Do
@@ -310,12 +310,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             refreshrate.Text = grabbedtext
         End If
-        lookforplayername = "VSync="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "VSync="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 ' Ends at "[", the first character of a following section header, not at another
@@ -329,12 +329,12 @@ Partial Public Class Form1
         ' InStr takes the first "Quality=" in the text, and that string is also the tail of
         ' "MainQuality=". This field therefore reads whichever of the two appears first in the
         ' file.
-        lookforplayername = "Quality="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Quality="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "V" Then Exit Do
@@ -343,12 +343,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             sound.Text = grabbedtext
         End If
-        lookforplayername = "VoipEnable="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "VoipEnable="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "S" Then Exit Do
@@ -357,12 +357,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             voip.Text = grabbedtext
         End If
-        lookforplayername = "SpeakerCount="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "SpeakerCount="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "[" Then Exit Do
@@ -371,12 +371,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             speaker.Text = grabbedtext
         End If
-        lookforplayername = "Effects="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Effects="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "S" Then Exit Do
@@ -385,12 +385,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             effects.Text = grabbedtext
         End If
-        lookforplayername = "Soldiers="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Soldiers="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "V" Then Exit Do
@@ -399,12 +399,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             solider.Text = grabbedtext
         End If
-        lookforplayername = "Vehicles="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Vehicles="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 ' Ends at "O", the initial of Overgrowth.
@@ -414,12 +414,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             vehicles.Text = grabbedtext
         End If
-        lookforplayername = "Overgrowth="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Overgrowth="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "U" Then Exit Do
@@ -428,12 +428,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             overgrowth.Text = grabbedtext
         End If
-        lookforplayername = "Undergrowth="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Undergrowth="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "S" Then Exit Do
@@ -442,12 +442,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             undergrowth.Text = grabbedtext
         End If
-        lookforplayername = "StaticObjects="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "StaticObjects="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "T" Then Exit Do
@@ -456,12 +456,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             staticobjects.Text = grabbedtext
         End If
-        lookforplayername = "Terrain="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Terrain="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "S" Then Exit Do
@@ -470,12 +470,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             terrian.Text = grabbedtext
         End If
-        lookforplayername = "Shadows="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Shadows="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "B" Then Exit Do
@@ -484,12 +484,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             shadow.Text = grabbedtext
         End If
-        lookforplayername = "Bloom="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Bloom="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "H" Then Exit Do
@@ -498,12 +498,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             bloom.Text = grabbedtext
         End If
-        lookforplayername = "HSAO="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "HSAO="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "M" Then Exit Do
@@ -512,12 +512,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             hbao.Text = grabbedtext
         End If
-        lookforplayername = "Water="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Water="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 11) = "MainQuality" Then Exit Do
@@ -526,12 +526,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             water.Text = grabbedtext
         End If
-        lookforplayername = "MainQuality="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "MainQuality="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "T" Then Exit Do
@@ -540,12 +540,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             preset.Text = grabbedtext
         End If
-        lookforplayername = "Texture="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Texture="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "D" Then Exit Do
@@ -554,12 +554,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             textures.Text = grabbedtext
         End If
-        lookforplayername = "DxVersion="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "DxVersion="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "A" Then Exit Do
@@ -568,12 +568,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             directx.Text = grabbedtext
         End If
-        lookforplayername = "Aniso="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Aniso="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "D" Then Exit Do
@@ -582,12 +582,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             Aniso.Text = grabbedtext
         End If
-        lookforplayername = "Detail="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "Detail="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "R" Then Exit Do
@@ -596,12 +596,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             detail.Text = grabbedtext
         End If
-        lookforplayername = "RenderAheadLimit="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "RenderAheadLimit="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i < Len(settings.Text)
                 If Mid(settings.Text, i, 1) = "F" Then Exit Do
@@ -610,12 +610,12 @@ Partial Public Class Form1
             grabbedtext = Mid(settings.Text, start, i - start)
             renderahead.Text = grabbedtext
         End If
-        lookforplayername = "FOV="
-        If InStr(settings.Text, lookforplayername, CompareMethod.Text) <> 0 Then
+        searchText = "FOV="
+        If InStr(settings.Text, searchText, CompareMethod.Text) <> 0 Then
             Dim start As Object
             Dim i As Object
             Dim grabbedtext As String
-            start = InStr(settings.Text, lookforplayername, CompareMethod.Text) + Len(lookforplayername)
+            start = InStr(settings.Text, searchText, CompareMethod.Text) + Len(searchText)
             i = start
             Do While i <= Len(settings.Text)
                 ' The last value ends at the line break after it or at the end of the text.
@@ -628,14 +628,14 @@ Partial Public Class Form1
 3:
         ' Both downloads run on the UI thread inside Load, so the form appears only after both
         ' images have arrived or failed.
-        Dim image As New System.Net.WebClient
-        Dim requiredImage As Byte() = image.DownloadData("http://cache.www.gametracker.com/server_info/203.0.113.10:19567/b_350x20_C692108-381007-FFFFFF-000000.png")
+        Dim wc As New System.Net.WebClient
+        Dim requiredImage As Byte() = wc.DownloadData("http://cache.www.gametracker.com/server_info/203.0.113.10:19567/b_350x20_C692108-381007-FFFFFF-000000.png")
         ' The MemoryStream is left open because a Bitmap built from a stream needs that stream for
         ' as long as the image lives.
         Dim ms As New IO.MemoryStream(requiredImage)
         Me.server1.Image = New Bitmap(ms)
-        Dim image1 As New System.Net.WebClient
-        Dim requiredImage1 As Byte() = image1.DownloadData("http://cache.www.gametracker.com/server_info/203.0.113.20:9103/b_350x20_C692108-381007-FFFFFF-000000.png")
+        Dim wc1 As New System.Net.WebClient
+        Dim requiredImage1 As Byte() = wc1.DownloadData("http://cache.www.gametracker.com/server_info/203.0.113.20:9103/b_350x20_C692108-381007-FFFFFF-000000.png")
         Dim ms1 As New IO.MemoryStream(requiredImage1)
         Me.ts1.Image = New Bitmap(ms1)
     End Sub
