@@ -91,11 +91,11 @@ Partial Public Class Form1
 
         Dim loaded As Image
         If selectsig.Text = "Sig1" Then
-            sig1.Image.Save("C:\" & savesigname.Text & ".jpg", Imaging.ImageFormat.Jpeg)
+            sig1.Image.Save(savesigloc, Imaging.ImageFormat.Jpeg)
 
             ' Reading the file back as an image throws if what was written cannot be loaded.
             ' Disposing it straight away releases the hold on the file.
-            loaded = Image.FromFile("C:\" & savesigname.Text & ".jpg")
+            loaded = Image.FromFile(savesigloc)
             loaded.Dispose()
             MsgBox("Save Succesful")
 
@@ -103,18 +103,18 @@ Partial Public Class Form1
 
         If selectsig.Text = "Sig2" Then
 
-            sig2.Image.Save("C:\" & savesigname.Text & ".jpg", Imaging.ImageFormat.Jpeg)
+            sig2.Image.Save(savesigloc, Imaging.ImageFormat.Jpeg)
 
-            loaded = Image.FromFile("C:\" & savesigname.Text & ".jpg")
+            loaded = Image.FromFile(savesigloc)
             loaded.Dispose()
             MsgBox("Save Succesful")
 
         End If
 
         If selectsig.Text = "Sig3" Then
-            sig3.Image.Save("C:\" & savesigname.Text & ".jpg", Imaging.ImageFormat.Jpeg)
+            sig3.Image.Save(savesigloc, Imaging.ImageFormat.Jpeg)
 
-            loaded = Image.FromFile("C:\" & savesigname.Text & ".jpg")
+            loaded = Image.FromFile(savesigloc)
             loaded.Dispose()
             MsgBox("Save Succesful")
 

@@ -43,7 +43,6 @@ Partial Public Class Form1
             End While
 
             result = Mid(web.Text, beginPos, currentPos - beginPos)
-            searchText = "Total Score: " & result
             TextBox1.Text = result
         End If
 
