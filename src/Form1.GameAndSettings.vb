@@ -403,14 +403,13 @@ Partial Public Class Form1
         ' Any error from Shell jumps to errHandler, but the label is also reached after a
         ' successful launch. The message only appears when the folder box is empty.
         On Error GoTo errHandler
-        Dim RetVal As Long
         If OSVersion.Checked = True Then
             ' The 64-bit client is launched when OSVersion is checked, the 32-bit one otherwise.
             ' Tag and nickname are joined and then escaped, so spaces or "&" in them stay inside
             ' the nickname parameter.
-            RetVal = Shell(TeamSpeakDir.Text & "ts3client_win64.exe " & "ts3server://203.0.113.10/?port=9103&nickname=" & Uri.EscapeDataString(TSTag.Text & TSNickname.Text), vbNormalFocus)
+            Shell(TeamSpeakDir.Text & "ts3client_win64.exe " & "ts3server://203.0.113.10/?port=9103&nickname=" & Uri.EscapeDataString(TSTag.Text & TSNickname.Text), vbNormalFocus)
         Else
-            RetVal = Shell(TeamSpeakDir.Text & "ts3client_win32.exe " & "ts3server://203.0.113.10/?port=9103&nickname=" & Uri.EscapeDataString(TSTag.Text & TSNickname.Text), vbNormalFocus)
+            Shell(TeamSpeakDir.Text & "ts3client_win32.exe " & "ts3server://203.0.113.10/?port=9103&nickname=" & Uri.EscapeDataString(TSTag.Text & TSNickname.Text), vbNormalFocus)
         End If
 errHandler:
         If TeamSpeakDir.Text = "" Then

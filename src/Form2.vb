@@ -6,11 +6,10 @@ Public Class Form2
             (ByVal lpBuffer As String, ByRef nSize As Integer) As Integer
 
     Public Function GetUserName() As String
-        Dim RetVal As Integer
         Dim sUsername As String = StrDup(50, " ")
         ' Passed ByRef as the buffer capacity, which must match the 50 characters allocated above.
         Dim lLenght As Integer = 50
-        RetVal = GetUserName(sUsername, lLenght)
+        GetUserName(sUsername, lLenght)
         ' The API ends the name with Chr(0) inside the 50-character buffer, so the name is cut at
         ' that first Chr(0).
         GetUserName = sUsername.Substring(0, sUsername.IndexOf(Chr(0)))
