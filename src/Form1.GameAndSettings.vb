@@ -78,7 +78,7 @@ Partial Public Class Form1
             ' writes the file without it.
             MsgBox("BC2 Settings Saved")
         End If
-        Dim sw As StreamWriter = File.CreateText(BC2Documents.Text & "settings.ini")
+        Dim sw As StreamWriter = File.CreateText(settingsfile)
         ' Each value is the control's text exactly as shown, written under the section header that
         ' precedes it.
         sw.WriteLine("[WindowSettings]")
